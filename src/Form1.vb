@@ -45,11 +45,11 @@ Public Class Form1
         End With
         ' The images are read from files beside the executable; a missing file makes
         ' Image.FromFile throw out of Form1_Load.
-        Me.Button1.Image = Image.FromFile(Application.StartupPath & "\off.gif")
-        Me.Button20.Image = Image.FromFile(Application.StartupPath & "\ten.gif")
+        Me.Button1.Image = Image.FromFile(Application.StartupPath & "/off.gif")
+        Me.Button20.Image = Image.FromFile(Application.StartupPath & "/ten.gif")
 
-        Me.Button21.Image = Image.FromFile(Application.StartupPath & "\up.gif")
-        Me.Button22.Image = Image.FromFile(Application.StartupPath & "\down.gif")
+        Me.Button21.Image = Image.FromFile(Application.StartupPath & "/up.gif")
+        Me.Button22.Image = Image.FromFile(Application.StartupPath & "/down.gif")
 
     End Sub
 
@@ -658,14 +658,14 @@ Public Class Form1
             SerialPort1.Parity = IO.Ports.Parity.None 'パリティビットをNoneに設定する
 
             ' The on image is set before Open and put back only if Open throws.
-            Me.Button1.Image = Image.FromFile(Application.StartupPath & "\on.gif")
+            Me.Button1.Image = Image.FromFile(Application.StartupPath & "/on.gif")
 
             'シリアルポートを開く
             Try
                 SerialPort1.Open()
             Catch ex As Exception  '例外が発生した時
                 MessageBox.Show(ex.Message, "エラー")
-                Me.Button1.Image = Image.FromFile(Application.StartupPath & "\off.gif")
+                Me.Button1.Image = Image.FromFile(Application.StartupPath & "/off.gif")
             End Try
             ' Marks the volume as not yet read, which lets the mode replies request it. This and
             ' the read below run even when Open failed; the Write then throws and is swallowed.
@@ -693,7 +693,7 @@ Public Class Form1
             'シリアルポートが開いているとき
         ElseIf SerialPort1.IsOpen = True Then
             ' The off image is set before Close, whether or not Close succeeds.
-            Me.Button1.Image = Image.FromFile(Application.StartupPath & "\off.gif")
+            Me.Button1.Image = Image.FromFile(Application.StartupPath & "/off.gif")
             'シリアルポートを閉じる
             Try
                 SerialPort1.Close()
