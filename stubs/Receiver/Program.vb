@@ -4,8 +4,9 @@
 ''' </summary>
 Module Program
     Sub Main(ByVal args As String())
-        Using radio As New Receiver(If(args.Length > 0, args(0), "COM1"))
-            Console.WriteLine("receiver 7E on {0}: type  dial 118.100  or  mode AM|FM|WFM", If(args.Length > 0, args(0), "COM1"))
+        Dim portName = If(args.Length > 0, args(0), "COM1")
+        Using radio As New Receiver(portName)
+            Console.WriteLine("receiver 7E on {0}: type  dial 118.100  or  mode AM|FM|WFM", portName)
             Dim line = Console.ReadLine()
             Do Until line Is Nothing
                 Dim words = line.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
