@@ -520,11 +520,14 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Label26 must hold a step number here; it holds "N" from port open until the first volume
-    ''' reply.
+    ''' Label26 holds "N" from port open until the first volume reply; the step is not known then,
+    ''' so both buttons send nothing.
     ''' </summary>
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         Dim st As String = Label26.Text
+        If st = "N" Then
+            Exit Sub
+        End If
         If st = "39" Then
         Else
             ' The String is turned into a number and back: "12" + 1 gives "13". The cap at 39 is
@@ -537,6 +540,9 @@ Public Class Form1
 
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         Dim st As String = Label26.Text
+        If st = "N" Then
+            Exit Sub
+        End If
         If st = "0" Then
         Else
             ' Stops at 0, the lowest step in both volume tables.
@@ -565,9 +571,9 @@ Public Class Form1
         str2(6) = str.Substring(0, 1)
         str2(7) = str.Substring(1, 1)
 
-        ' str2(1) is the 1 GHz digit.
-        If str2(1) = "1" Then
-            st = str2(1) & str2(0) & str2(2) & str2(3) & "." & str2(4) & str2(5) & str2(6) & " KHz"
+        ' str2(1) is the 1 GHz digit, shown in front of the MHz digits when it is not 0.
+        If str2(1) <> "0" Then
+            st = str2(1) & str2(0) & str2(2) & str2(3) & "." & str2(4) & str2(5) & str2(6) & " MHz"
             TextBox3.Text = st
         Else
             st = str2(0) & str2(2) & str2(3) & "." & str2(4) & str2(5) & str2(6) & " MHz"
@@ -658,6 +664,8 @@ Public Class Form1
             SerialPort1.Parity = IO.Ports.Parity.None 'パリティビットをNoneに設定する
 
             ' The on image is set before Open and put back only if Open throws.
+            ' The image shown until now is released before the next one is loaded.
+            Me.Button1.Image.Dispose()
             Me.Button1.Image = Image.FromFile(Application.StartupPath & "/on.gif")
 
             'シリアルポートを開く
@@ -665,6 +673,7 @@ Public Class Form1
                 SerialPort1.Open()
             Catch ex As Exception  '例外が発生した時
                 MessageBox.Show(ex.Message, "エラー")
+                Me.Button1.Image.Dispose()
                 Me.Button1.Image = Image.FromFile(Application.StartupPath & "/off.gif")
             End Try
             ' Marks the volume as not yet read, which lets the mode replies request it. This and
@@ -693,6 +702,7 @@ Public Class Form1
             'シリアルポートが開いているとき
         ElseIf SerialPort1.IsOpen = True Then
             ' The off image is set before Close, whether or not Close succeeds.
+            Me.Button1.Image.Dispose()
             Me.Button1.Image = Image.FromFile(Application.StartupPath & "/off.gif")
             'シリアルポートを閉じる
             Try

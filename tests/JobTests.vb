@@ -95,6 +95,15 @@ Public Class JobTests
     End Sub
 
     <Fact>
+    Public Sub VolumeBeforeTheFirstVolumeReplySendsNothing()
+        form.Button1.PerformClick()
+        form.Button21.PerformClick()
+        form.Button22.PerformClick()
+        WaitFor(Function() form.Label100.Text = "16/39")
+        Assert.Equal(102, radio.Level)
+    End Sub
+
+    <Fact>
     Public Sub VolumeStopsAtTheTopAndTheBottomStep()
         radio.Level = 250
         Connect()
