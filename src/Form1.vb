@@ -717,7 +717,7 @@ Public Class Form1
     ''' Typed frequency. Unlike the presets it does not check that the port is open; with the port
     ''' closed, the command is dropped in 周波数変換.
     ''' </summary>
-    Private Sub Button220_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         ' Only length is checked; shorter parts are zero-padded in 周波数変換.
         If Tx220_1.TextLength > 3 Then
             MsgBox("周波数を半角で3桁以内で入力して下さい", , "入力エラー")
