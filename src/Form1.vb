@@ -80,11 +80,8 @@ Public Class Form1
     ''' Headers beginning 7E E0, the order this form writes, match no branch.
     ''' </summary>
     Private Sub Rx_Main(ByVal SP1Data As Integer)
-        Dim rxByte As Byte = CByte(SP1Data)
-        ' Turns the byte into two hex digits through its decimal text: 254 gives "254", then "FE";
-        ' 5 gives "5", padded to "05".
-        Dim str As String = CStr(rxByte)
-        str = Hex(str) '16進数に変換
+        ' Turns the byte into two hex digits: 254 gives "FE"; 5 gives "5", padded to "05".
+        Dim str As String = Hex(SP1Data) '16進数に変換
         str = str.PadLeft(2, "0"c) '2桁に整形する
 
         ' True only after two FE bytes in a row; both labels start as "FD", so bytes before the
@@ -660,7 +657,7 @@ Public Class Form1
 
             'SerialPort1のプロパティにコンボボックスで選択されているポート番号を設定する
             SerialPort1.PortName = ComboBox1.Text
-            SerialPort1.BaudRate = CInt("9600") 'ボーレートを設定する
+            SerialPort1.BaudRate = 9600 'ボーレートを設定する
             SerialPort1.Parity = IO.Ports.Parity.None 'パリティビットをNoneに設定する
 
             ' The on image is set before Open and put back only if Open throws.
