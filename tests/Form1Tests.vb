@@ -1,9 +1,9 @@
 ''' <summary>
-''' Each job through Form1 as the program runs it: the form shown, its own buttons clicked, the
-''' receiver stand-in on a pseudo-terminal linked as COM7 in the working directory, and Mono's
-''' missing DataReceived raised by the stand-in in stubs/Launcher.
+''' What the window does, through Form1 as the program runs it: the form shown, its own buttons
+''' clicked, the receiver stand-in on a pseudo-terminal linked as COM7 in the working directory, and
+''' Mono's missing DataReceived raised by the stand-in in stubs/Launcher.
 ''' </summary>
-Public Class JobTests
+Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly radio As New Receiver("COM7")
